@@ -33,7 +33,7 @@ Public Class Form1
 
             Dim doublSexe As Double
             Dim doublCreatinine As Double
-            Dim doublCock As Double
+            Dim doublClairance As Double
 
             If RadioButtonHomme.Checked = True Then
                 doublSexe = 1.0
@@ -53,19 +53,19 @@ Public Class Form1
             If RadioButtonMGL.Checked = True Then
                 ' Dividing mg/l by 10 gives mg/dl. For example, 10 mg/l at age 50 with male sex
                 ' gives 186.3 × 1 × 1 × 50^-0.203 ≈ 84.2.
-                doublCock = 186.3 * doublSexe * ((doublCreatinine / 10) ^ (-1.154)) * (intAge ^ (-0.203))
+                doublClairance = 186.3 * doublSexe * ((doublCreatinine / 10) ^ (-1.154)) * (intAge ^ (-0.203))
             Else
                 ' Dividing µmol/l by 88.4 gives mg/dl, so 88.4 µmol/l and 10 mg/l give the same
                 ' result.
-                doublCock = 186.3 * doublSexe * ((doublCreatinine / 88.4) ^ (-1.154)) * (intAge ^ (-0.203))
+                doublClairance = 186.3 * doublSexe * ((doublCreatinine / 88.4) ^ (-1.154)) * (intAge ^ (-0.203))
             End If
 
             If RadioButtonOui.Checked = True Then
-                doublCock = doublCock * 1.21
+                doublClairance = doublClairance * 1.21
             End If
 
             ' The result is rounded to three decimals for display only.
-            TextBox3.Text = CStr(Math.Round(doublCock, 3))
+            TextBox3.Text = CStr(Math.Round(doublClairance, 3))
 
         Catch ex As Exception
             MessageBox.Show("Une erreur est survenue : " & ex.Message.ToString, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
