@@ -68,7 +68,7 @@ Public Class Form1
             TextBox3.Text = CStr(Math.Round(doublClairance, 3))
 
         Catch ex As Exception
-            MessageBox.Show("Une erreur est survenue : " & ex.Message.ToString, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            MessageBox.Show("Une erreur est survenue : " & ex.Message, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
